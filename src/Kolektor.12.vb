@@ -452,7 +452,7 @@ Partial Public Class Kolektor
             Label6.Text = "for slope 0 - 90°" 
         ElseIf CmbHpp2abs.Text = "Niemann" Then
             Label6.Text = "for slope 45°" 
-        ElseIf CmbHpp2abs.Text = "Matuška" Then
+        ElseIf CmbHpp2abs.Text = "Correlation A1" Then
             Label6.Text = "for any slope" 
         End If
     End Sub
