@@ -29,6 +29,8 @@ Partial Public Class Kolektor
             x.WriteLine(TxtHa.Text)
             x.WriteLine(TxtLg.Text)
             x.WriteLine(TxtHg.Text)
+            x.WriteLine(TxtLf1.Text)
+            x.WriteLine(TxtLf2.Text)
             x.WriteLine(Txtdp2abs.Text)
             x.WriteLine(Txtdz2abs.Text)
             ' Checked is written as the text True or False.
@@ -56,7 +58,6 @@ Partial Public Class Kolektor
             x.WriteLine(Txtdskla.Text)
             x.WriteLine(TxtTaun.Text)
             x.WriteLine(TxtRon.Text)
-            x.WriteLine(TxtOdrazivost.Text)
             x.WriteLine(TxtEzp1.Text)
             x.WriteLine(TxtEzp2.Text)
             x.WriteLine(TxtLambda0.Text)
