@@ -78,12 +78,12 @@ Module G_Tisk
         gfx.DrawString(CStr(Abprint), fn1, Brushes.Black, 690, 280)
         gfx.DrawString("m2", fn1, Brushes.Black, 720, 280)
         gfx.DrawString("Tloušťka vzd. mezery zasklení - abs ", fn1, Brushes.Black, 430, 300)
-        ' This prints the value as stored, with no scaling, even though the unit is "mm". The same
-        ' holds for dz2abs, Sspoje, Tspoje and diz.
-        gfx.DrawString(CStr(dp2abs), fn1, Brushes.Black, 690, 300)
+        ' dp2abs, dz2abs and diz are kept in metres, so they are scaled by 1000 for the "mm" unit.
+        ' Sspoje and Tspoje are kept as typed, in millimetres.
+        gfx.DrawString(CStr(dp2abs * 1000), fn1, Brushes.Black, 690, 300)
         gfx.DrawString("mm", fn1, Brushes.Black, 720, 300)
         gfx.DrawString("Tloušťka vzd. mezery zasklení - rám ", fn1, Brushes.Black, 430, 320)
-        gfx.DrawString(CStr(dz2abs), fn1, Brushes.Black, 690, 320)
+        gfx.DrawString(CStr(dz2abs * 1000), fn1, Brushes.Black, 690, 320)
         gfx.DrawString("mm", fn1, Brushes.Black, 720, 320)
 
         gfx.DrawString("Parametry absorbéru ", fn2, Brushes.Black, 50, 360)
@@ -170,7 +170,7 @@ Module G_Tisk
         gfx.DrawString("Materiál izolace", fn1, Brushes.Black, 50, 680)
         gfx.DrawString(CStr(MaterialIzol), fn1, Brushes.Black, 310, 680)
         gfx.DrawString("Tloušťka izolace", fn1, Brushes.Black, 50, 700)
-        gfx.DrawString(CStr(diz), fn1, Brushes.Black, 310, 700)
+        gfx.DrawString(CStr(diz * 1000), fn1, Brushes.Black, 310, 700)
         gfx.DrawString("mm", fn1, Brushes.Black, 350, 700)
         gfx.DrawString("Tepelná vodivost izolace", fn1, Brushes.Black, 50, 720)
         gfx.DrawString(CStr(lambdaiz), fn1, Brushes.Black, 310, 720)
