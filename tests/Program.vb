@@ -29,7 +29,7 @@ Module Program
             If TypeOf dialog Is Form1 Then
                 CType(dialog.Controls("btnPokracuj"), Button).PerformClick()
             ElseIf dialog.GetType().Name = "MessageBoxForm" Then
-                Zpravy.Add(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog))
+                Zpravy.Add(Pole(dialog.GetType(), dialog, "msgbox_text"))
                 dialog.Close()
             ElseIf Odpoved IsNot Nothing AndAlso Odpoved(dialog) Then
                 Odpoved = Nothing
@@ -37,4 +37,28 @@ Module Program
         Next
     End Sub
 
+    ''' <summary>
+    ''' Answers the next showing of one of the form's common dialogs as a user does: a file dialog
+    ''' gets the path typed and its Save or Open pressed, or Cancel when no path is given; the
+    ''' print dialog gets OK pressed.
+    ''' </summary>
+    Sub OdpovezDialogu(ByVal dialog As CommonDialog, Optional ByVal cesta As String = Nothing)
+        Odpoved = Function(okno)
+                      If okno IsNot Pole(GetType(CommonDialog), dialog, "form") Then Return False
+                      If TypeOf dialog Is PrintDialog Then
+                          CType(Pole(GetType(PrintDialog), dialog, "accept_button"), Button).PerformClick()
+                      ElseIf cesta Is Nothing Then
+                          CType(Pole(GetType(FileDialog), dialog, "cancelButton"), Button).PerformClick()
+                      Else
+                          CType(Pole(GetType(FileDialog), dialog, "fileNameComboBox"), ComboBox).Text = cesta
+                          CType(Pole(GetType(FileDialog), dialog, "openSaveButton"), Button).PerformClick()
+                      End If
+                      Return True
+                  End Function
+    End Sub
+
+    ''' <summary>Reads a private field of Mono's dialogs, which show no text or button otherwise.</summary>
+    Private Function Pole(ByVal typ As Type, ByVal objekt As Object, ByVal jmeno As String) As Object
+        Return typ.GetField(jmeno, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(objekt)
+    End Function
 End Module
