@@ -60,7 +60,7 @@ Public Class PravidlaTests
         Assert.Equal(5.3 + 3.6 * 4, CSng(okno.Txthpp1a.Text), 3)
         okno.Txtw.Text = "6"
         Assert.Equal(6.47 * 6 ^ 0.78, CSng(Vypocti(okno).Txthpp1a.Text), 3)
-        Dim uSamostatny = okno.TxtFR.Text
+        Dim frSamostatny = okno.TxtFR.Text
 
         ' Built into the envelope, the coefficient scales by Sqrt(Lc / Lf), with Lc = 4/3 from
         ' La 2 and Ha 1, and Lf = 1.6 from Lf1 4 and Lf2 1.
@@ -68,7 +68,7 @@ Public Class PravidlaTests
         okno.Option2.Checked = True
         okno.TxtLf1.Text = "4"
         Assert.Equal(6.47 * 6 ^ 0.78 * Math.Sqrt((4 / 3) / 1.6), CSng(Vypocti(okno).Txthpp1a.Text), 3)
-        Assert.NotEqual(uSamostatny, okno.TxtFR.Text)
+        Assert.NotEqual(frSamostatny, okno.TxtFR.Text)
     End Sub
 
     <Fact>

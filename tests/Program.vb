@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -11,17 +9,20 @@ Module Program
     Public Zpravy As New List(Of String)
     Public Odpoved As Func(Of Form, Boolean)
     Private Casovac As Timer
+    Private Okno As Kolektor
 
+    ''' <summary>Closes the window of the test before and starts a new one.</summary>
     Function Spust() As Kolektor
         Odpoved = Nothing
+        If Okno IsNot Nothing Then Okno.Dispose()
         If Casovac IsNot Nothing Then Casovac.Dispose()
         Casovac = New Timer With {.Interval = 100}
         AddHandler Casovac.Tick, AddressOf Odpovez
         Casovac.Start()
-        Dim okno As New Kolektor
-        okno.Show()
+        Okno = New Kolektor
+        Okno.Show()
         Zpravy.Clear()
-        Return okno
+        Return Okno
     End Function
 
     Private Sub Odpovez(ByVal sender As Object, ByVal e As EventArgs)
@@ -59,6 +60,6 @@ Module Program
 
     ''' <summary>Reads a private field of Mono's dialogs, which show no text or button otherwise.</summary>
     Private Function Pole(ByVal typ As Type, ByVal objekt As Object, ByVal jmeno As String) As Object
-        Return typ.GetField(jmeno, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(objekt)
+        Return typ.GetField(jmeno, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(objekt)
     End Function
 End Module

@@ -13,7 +13,6 @@ Public Class UlohyTests
         Assert.Equal("0.004", okno.TxtM1.Text)
         Assert.Equal("0.874", okno.TxtTauAlfa.Text)
         Assert.Equal("300", okno.TxtCspoj.Text)
-        okno.Dispose()
     End Sub
 
     <Fact>
@@ -26,7 +25,6 @@ Public Class UlohyTests
         okno.TxtLa.Text = "abc"
         Assert.Equal({"Invalid input!"}, Zpravy)
         Assert.Equal("2.5", okno.TxtAa.Text)
-        okno.Dispose()
     End Sub
 
     <Fact>
@@ -65,7 +63,6 @@ Public Class UlohyTests
         Assert.Equal("Thermal resistance", okno.Label53.Text)
         okno.RdbVypocet1.Checked = True
         Assert.False(okno.MnuExportItem.Enabled)
-        okno.Dispose()
     End Sub
 
     <Fact>
@@ -89,7 +86,6 @@ Public Class UlohyTests
         okno.TxtG.Text = ""
         okno.MnuVypocetItem.PerformClick()
         Assert.Equal({"Invalid input!!"}, Zpravy)
-        okno.Dispose()
     End Sub
 
     <Fact>
@@ -111,7 +107,6 @@ Public Class UlohyTests
         Assert.InRange(CSng(Tstag), 100, 409)
         Assert.True(okno.MnuExportItem.Enabled)
         Assert.Equal(0, okno.ProgressBar1.Value)
-        okno.Dispose()
     End Sub
 
     <Fact>
