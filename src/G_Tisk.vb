@@ -16,6 +16,8 @@ Module G_Tisk
         fn3 = New Font("Arial", 14, FontStyle.Bold)
         Dim fSymbol As New Font("Symbol", 10, FontStyle.Regular)
         Dim gfx As Graphics = ev.Graphics
+        ' Mono's printer Graphics takes a unit as a point, not as 1/100 inch as the preview does.
+        If Type.GetType("Mono.Runtime") IsNot Nothing And Not CType(sender, PrintDocument).PrintController.IsPreview Then gfx.ScaleTransform(72 / 100, 72 / 100)
 
         gfx.DrawString("QX", New Font("Comic Sans MS", 14, FontStyle.Italic), Brushes.Green, 50, 50)
         ' This x offset is fixed rather than measured from the first word. Changing the logo text

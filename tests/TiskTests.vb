@@ -75,5 +75,6 @@ Public Class TiskTests
         Next
         Assert.Matches("Teplota vstupující látky +50 +°C", text)
         Assert.Matches("Tloušťka izolace +50 +mm", text)
+        Assert.Matches("Tloušťka vzd. mezery zasklení - abs +20 +mm", text)
     End Sub
 End Class
