@@ -72,11 +72,11 @@ Module F_Prestupy_vnejsi
         '--------------------------
         'Vypocet hsp1a
 
-        Sat = 611 * Exp(17.27 * (Ta / (Ta - 36)))
-        PartlPres = Sat * fi
-        ' fi must be above 0; at 0 the Log is -Infinity, Lmbd becomes 0 and the Brunt term becomes
+        Sat = 611 * Exp(17.27 * (Ta / (Ta + k - 36)))
+        PartlPres = Sat * fi / 100
+        ' fi must be above 0; at 0 the Log is -Infinity, Lmbd becomes -k and the Brunt term becomes
         ' Infinity.
-        Lmbd = (5179.25 / (20.519 - Log((760 * PartlPres / 101325))))
+        Lmbd = (5179.25 / (20.519 - Log((760 * PartlPres / 101325)))) - k
 
 
         ' If no name matches, Tatm stays 0.
@@ -85,19 +85,19 @@ Module F_Prestupy_vnejsi
         End If
 
         If SalaniHsp1a = "Swinbank" Then
-            Tatm = 0.0552 * (Ta ^ (1.5))
+            Tatm = 0.0552 * ((Ta + k) ^ (1.5)) - k
         End If
 
         If SalaniHsp1a = "Bliss" Then
-            Tatm = (0.8004 + (0.00396 * Lmbd)) ^ 0.25
+            Tatm = (Ta + k) * (0.8004 + (0.00396 * Lmbd)) ^ 0.25 - k
         End If
 
         If SalaniHsp1a = "Berdahl, Martin" Then
-            Tatm = (0.711 + (0.0056 * Lmbd) + (0.000073 * (Lmbd ^ 2))) ^ 0.25
+            Tatm = (Ta + k) * (0.711 + (0.0056 * Lmbd) + (0.000073 * (Lmbd ^ 2))) ^ 0.25 - k
         End If
 
         If SalaniHsp1a = "Brunt" Then
-            Tatm = (0.564 + (0.059 * (PartlPres ^ (-0.5)))) ^ 0.25
+            Tatm = (Ta + k) * (0.564 + (0.059 * (PartlPres ^ (-0.5)))) ^ 0.25 - k
         End If
 
         ' (T1 + T2)(T1^2 + T2^2) equals (T1^4 - T2^4)/(T1 - T2), so this is the radiative

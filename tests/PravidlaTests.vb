@@ -72,6 +72,20 @@ Public Class PravidlaTests
     End Sub
 
     <Fact>
+    Public Sub SalaniNaOblohu_TeplotaOblohyPodleModelu()
+        ' Ta 20 °C and 50 % humidity put the dew point at 9.15 °C; each model's sky temperature,
+        ' in kelvin, enters the radiative coefficient from the glazing.
+        Dim okno = Spust()
+        For Each model In {("Swinbank", 0.0552 * 293.15 ^ 1.5),
+                           ("Bliss", 293.15 * (0.8004 + 0.00396 * 9.15) ^ 0.25),
+                           ("Berdahl, Martin", 293.15 * (0.711 + 0.0056 * 9.15 + 0.000073 * 9.15 ^ 2) ^ 0.25)}
+            okno.CmbHsp1a.Text = model.Item1
+            Dim tp1 = CSng(Vypocti(okno).TxtTp1.Text) + 273.15
+            Assert.Equal(ezp1 * SBconst * (tp1 + model.Item2) * (tp1 ^ 2 + model.Item2 ^ 2), CSng(okno.Txthsp1a.Text), 2)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Geometrie_VetsiAperturaJenVaruje()
         Dim okno = Spust()
         okno.TxtLa.Text = "3"
