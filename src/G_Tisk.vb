@@ -15,14 +15,15 @@ Module G_Tisk
         fn2 = New Font("Arial", 12, FontStyle.Bold)
         fn3 = New Font("Arial", 14, FontStyle.Bold)
         Dim fSymbol As New Font("Symbol", 10, FontStyle.Regular)
+        Dim fLogo As New Font("Comic Sans MS", 14, FontStyle.Italic)
         Dim gfx As Graphics = ev.Graphics
         ' Mono's printer Graphics takes a unit as a point, not as 1/100 inch as the preview does.
         If Type.GetType("Mono.Runtime") IsNot Nothing And Not CType(sender, PrintDocument).PrintController.IsPreview Then gfx.ScaleTransform(72 / 100, 72 / 100)
 
-        gfx.DrawString("QX", New Font("Comic Sans MS", 14, FontStyle.Italic), Brushes.Green, 50, 50)
+        gfx.DrawString("QX", fLogo, Brushes.Green, 50, 50)
         ' This x offset is fixed rather than measured from the first word. Changing the logo text
         ' or font means adjusting this position by hand.
-        gfx.DrawString("Works", New Font("Comic Sans MS", 14, FontStyle.Italic), Brushes.MidnightBlue, 75, 50)
+        gfx.DrawString("Works", fLogo, Brushes.MidnightBlue, 75, 50)
         gfx.DrawString("Koletor 2.1", fn2, Brushes.Black, 200, 50)
         gfx.DrawString("Program pro výpočet účinnosti plochého lyrového kolektoru", fn1b, Brushes.Black, 200, 70)
         ' The rule spans both column blocks, from x=50 to 770. It separates the title area from
@@ -156,6 +157,7 @@ Module G_Tisk
         gfx.DrawString(CStr(taun), fn1, Brushes.Black, 310, 620)
         gfx.DrawString("-", fn1, Brushes.Black, 350, 620)
         gfx.DrawString("Odrazivost slunečního záření zasklení ", fn1, Brushes.Black, 50, 640)
+        gfx.DrawString(CStr(ron), fn1, Brushes.Black, 310, 640)
         gfx.DrawString("-", fn1, Brushes.Black, 350, 640)
 
         gfx.DrawString("Emisivita vnějšího povrchu zasklení ", fn1, Brushes.Black, 430, 600)
@@ -188,6 +190,9 @@ Module G_Tisk
         gfx.DrawString("-", fn1, Brushes.Black, 720, 720)
         gfx.DrawString("Výsledky ", fn2, Brushes.Black, 50, 740)
 
+        For Each pismo As Font In {fmNorm, fn1, fn1b, fn2, fn3, fSymbol, fLogo}
+            pismo.Dispose()
+        Next
         ' This clears only the local variable. The Graphics comes from the event args and is not
         ' disposed here.
         gfx = Nothing

@@ -76,5 +76,6 @@ Public Class TiskTests
         Assert.Matches("Teplota vstupující látky +50 +°C", text)
         Assert.Matches("Tloušťka izolace +50 +mm", text)
         Assert.Matches("Tloušťka vzd. mezery zasklení - abs +20 +mm", text)
+        Assert.Matches("Odrazivost slunečního záření zasklení +0.06 +-", text)
     End Sub
 End Class
