@@ -2,7 +2,7 @@
 ''' Every value here is shared global state; Geometrie must set Aa before Prutok reads it to work
 ''' out m.
 ''' </summary>
-Module _01_Deklarace
+Module A_Deklarace
     Public Tin, Tabs, TabsK, Tm, TmK, Dt, Tp1, Tp2, Tz1, Tz2, Tout As Single
     Public Gr123, Nu123, Kin123, Pr123, Qu, FR, Fscarou As Single
     Public lambdavzd123, malem, G, Ta, fi, W, Beta, BetaSt, estr, Rk As Single
