@@ -1,6 +1,6 @@
 Partial Public Class Kolektor
     Inherits System.Windows.Forms.Form
-#Region "InitializeComponentP5"
+#Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Kolektor))
