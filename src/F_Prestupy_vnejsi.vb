@@ -62,8 +62,6 @@ Module F_Prestupy_vnejsi
     '--------------------------------------
     Public Function hsp1a()
 
-        Dim plocha As Single
-
         Dim Sat As Single
         Dim PartlPres As Single
         Dim Lmbd As Single
@@ -116,12 +114,8 @@ Module F_Prestupy_vnejsi
 
     Public Function hvp1p2()
 
-        Dim hcardp1p2 As Single
-
-        hcardp1p2 = lambda0
-
         ' For example, lambda0 = 1 and dskla = 0.004 give 250.
-        hvp1p2 = hcardp1p2 / dskla
+        hvp1p2 = lambda0 / dskla
 
         Return hvp1p2
 
@@ -132,19 +126,15 @@ Module F_Prestupy_vnejsi
     Public Function hsp2abs()
 
         Dim plocha As Single
-        Dim hspirok As Single
-        Dim hsp2asurv As Object
 
 
         ' This is the effective emissivity of two facing surfaces; 0.9 and 0.1 give 1/(1.111 + 10
         ' - 1) ≈ 0.099.
         plocha = 1 / (1 / ezp2 + 1 / eabsp - 1)
 
-        hsp2asurv = plocha * SBconst * _
+        Return plocha * SBconst * _
             (Tp2 + k + (Tabs + k)) * _
             ((Tp2 + k) ^ 2 + (Tabs + k) ^ 2)
-
-        Return hsp2asurv
 
     End Function
 
@@ -161,16 +151,9 @@ Module F_Prestupy_vnejsi
         Dim Prpom2abs As Single
         Dim Grp2abs As Single
         Dim nusln2abs As Single
-        Dim ijformap2abs As Single
         Dim ChinkelOprav As Single
         Dim hbetap2abs As Single
-        Dim hconvzpsurv As Object
-        Dim OprPrestup As Single
         Dim Prvn As Single  'prvni cast za leve zavorce
-
-        Dim NS As Single
-        Dim Odst As Single
-        Dim Dopor As Single
 
         '-------------------------
         'Vypocet hpp2abs
@@ -194,12 +177,6 @@ Module F_Prestupy_vnejsi
 
             Dim Prvd As Single  'druha cast za leve zavorce
             Dim Prtr As Single  'treti cast za leve zavorce
-            Dim ShNu As Single  'skutecne Nu
-            Dim InAn As Single  'vstup z matematickeho vyjadreni Nusselta
-            Dim prt22 As Single 'prvni podtrzena cast
-            Dim prt1 As Single 'prvni verze prvni podtrzene casti
-            Dim prt12 As Single 'druha verze prvni podtrzene casti
-            Dim prt2 As Single 'druha podtrzena cast
 
 
             ' The product Grp2abs*nusln2abs*Cos(Beta) is what these terms use; at 5830, Prvn = 1 -
@@ -286,16 +263,12 @@ Module F_Prestupy_vnejsi
     Public Function hsz2abs()
 
         Dim plocha As Single
-        Dim hspirok As Single
-        Dim hsz2asurv As Object
 
         plocha = 1 / (1 / eizol + 1 / eabsz - 1)
 
-        hsz2asurv = plocha * SBconst * _
+        Return plocha * SBconst * _
             ((Tz2 + k) + (Tabs + k)) * _
             ((Tz2 + k) ^ 2 + (Tabs + k) ^ 2)
-
-        Return hsz2asurv
 
     End Function
     '--------------------------------------------------------------------------
@@ -400,10 +373,8 @@ Module F_Prestupy_vnejsi
     Public Function hsz1a()
 
         Dim plocha As Single
-        Dim hsz1asurv As Object
         plocha = 1 / (1 / ez1 + 1 / estr - 1)
-        hsz1asurv = plocha * SBconst * (Tz1 + k + (Ta + k)) * ((Tz1 + k) ^ 2 + (Ta + k) ^ 2)
-        Return hsz1asurv
+        Return plocha * SBconst * (Tz1 + k + (Ta + k)) * ((Tz1 + k) ^ 2 + (Ta + k) ^ 2)
 
     End Function
 

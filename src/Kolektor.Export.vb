@@ -10,7 +10,6 @@ Partial Public Class Kolektor
     Private Sub MnuExportItem_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles MnuExportItem.Click
         Dim FSO, TF
-        Dim counter As Single
 
         SaveFileDialog1.Filter = "Výsledky programu Kolektor (*.res)|*.res"
         If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
@@ -24,9 +23,8 @@ Partial Public Class Kolektor
                 If Vypocet1 = True Then
                     Tin = CSng(TeplotaIN)
                 Else
-                    counter = 1
                     ' Stepped inlet temperature equals 9 + o, so point 21 gives 30.
-                    Tin = 9 + counter * o
+                    Tin = 9 + o
                 End If
                 TF.WriteLine(CStr(Tin) & "; " & PoleTmred(o) & "; " & PoleTinred(o) & "; " & PoleTabsred(o) & "; " & PoleEta(o))
             Next

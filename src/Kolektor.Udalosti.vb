@@ -33,8 +33,7 @@ Partial Public Class Kolektor
             AddHandler PrintDocument1.PrintPage, AddressOf G_Tisk.PrintText
             PrintDialog1.Document = PrintDocument1
             ' On Cancel nothing is printed and no error is shown.
-            Dim DialogResult As DialogResult = PrintDialog1.ShowDialog
-            If DialogResult = Windows.Forms.DialogResult.OK Then
+            If PrintDialog1.ShowDialog = DialogResult.OK Then
                 PrintDocument1.Print()
             End If
         Catch ex As Exception

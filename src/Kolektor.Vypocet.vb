@@ -240,14 +240,11 @@ Partial Public Class Kolektor
                 ProgressBar1.Value = o
 
                 '****************************************************Rozsah vypoctenych teplot*****************************************************
-                Dim deltaT As Single
-
                 If Vypocet1 = True Then
                     Tin = TeplotaIN
                 Else
-                    deltaT = 1
                     ' The sweep covers inlet temperatures 10 to 409 in steps of 1.
-                    Tin = 9 + deltaT * o
+                    Tin = 9 + o
                 End If
 
                 LblTin.Text = Tin
