@@ -342,7 +342,7 @@ Module F_Prestupy_vnejsi
         If PrestupHpz2abs = "Correlation A1" Then
             ' This constant equals the A1 bracket in hpp2abs at BetaSt = 90: 0.1464 - 0.0002602*90
             ' - 0.000002046*8100 = 0.1064094.
-            hbetaz2abs = 0.10640940000000002 * (Grp22abs * nusln22abs) ^ 0.29
+            hbetaz2abs = 0.1064094 * (Grp22abs * nusln22abs) ^ 0.29
             If hbetaz2abs < 1 Then
                 hbetaz2abs = 1
             End If
