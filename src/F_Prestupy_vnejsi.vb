@@ -64,7 +64,7 @@ Module F_Prestupy_vnejsi
 
         Dim Sat As Single
         Dim PartlPres As Single
-        Dim Lmbd As Single
+        Dim Tdew As Single
         Dim Tatm As Single
 
         '--------------------------
@@ -72,9 +72,9 @@ Module F_Prestupy_vnejsi
 
         Sat = 611 * Exp(17.27 * (Ta / (Ta + k - 36)))
         PartlPres = Sat * fi / 100
-        ' fi must be above 0; at 0 the Log is -Infinity, Lmbd becomes -k and the Brunt term becomes
+        ' fi must be above 0; at 0 the Log is -Infinity, Tdew becomes -k and the Brunt term becomes
         ' Infinity.
-        Lmbd = (5179.25 / (20.519 - Log((760 * PartlPres / 101325)))) - k
+        Tdew = (5179.25 / (20.519 - Log((760 * PartlPres / 101325)))) - k
 
 
         ' If no name matches, Tatm stays 0.
@@ -87,11 +87,11 @@ Module F_Prestupy_vnejsi
         End If
 
         If SalaniHsp1a = "Bliss" Then
-            Tatm = (Ta + k) * (0.8004 + (0.00396 * Lmbd)) ^ 0.25 - k
+            Tatm = (Ta + k) * (0.8004 + (0.00396 * Tdew)) ^ 0.25 - k
         End If
 
         If SalaniHsp1a = "Berdahl, Martin" Then
-            Tatm = (Ta + k) * (0.711 + (0.0056 * Lmbd) + (0.000073 * (Lmbd ^ 2))) ^ 0.25 - k
+            Tatm = (Ta + k) * (0.711 + (0.0056 * Tdew) + (0.000073 * (Tdew ^ 2))) ^ 0.25 - k
         End If
 
         If SalaniHsp1a = "Brunt" Then
@@ -151,7 +151,7 @@ Module F_Prestupy_vnejsi
         Dim Prpom2abs As Single
         Dim Grp2abs As Single
         Dim nusln2abs As Single
-        Dim ChinkelOprav As Single
+        Dim SchinkelOprav As Single
         Dim hbetap2abs As Single
         Dim Prvn As Single  'prvni cast za leve zavorce
 
@@ -225,8 +225,8 @@ Module F_Prestupy_vnejsi
 
         'Schinkel
         If PrestupHpp2abs = "Schinkel" Then
-            ChinkelOprav = -0.0000000000040972 * BetaSt ^ 6 + 0.0000000011293 * BetaSt ^ 5 - 0.00000011747 * BetaSt ^ 4 + 0.0000056193 * BetaSt ^ 3 - 0.00011792 * BetaSt ^ 2 + 0.00063153 * BetaSt + 0.079985
-            hbetap2abs = ChinkelOprav * (Grp2abs * nusln2abs) ^ (1 / 3)
+            SchinkelOprav = -0.0000000000040972 * BetaSt ^ 6 + 0.0000000011293 * BetaSt ^ 5 - 0.00000011747 * BetaSt ^ 4 + 0.0000056193 * BetaSt ^ 3 - 0.00011792 * BetaSt ^ 2 + 0.00063153 * BetaSt + 0.079985
+            hbetap2abs = SchinkelOprav * (Grp2abs * nusln2abs) ^ (1 / 3)
         End If
 
         'Niemann

@@ -473,7 +473,7 @@ Partial Public Class Kolektor
 
     End Sub
 
-    Private Sub TxtPomerX_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPomerX.TextChanged
+    Private Sub TxtPomerX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPomerX.TextChanged
         Try
             B_Deklarace_objektu.Pomerx = CType(TxtPomerX.Text, Single)
 
@@ -485,7 +485,7 @@ Partial Public Class Kolektor
         End Try
     End Sub
 
-    Private Sub CmbLatkaX_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbLatkaX.SelectedIndexChanged
+    Private Sub CmbLatkaX_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbLatkaX.SelectedIndexChanged
         If CmbLatkaX.Text = "Water" Then
             TxtPomerX.Enabled = False
             ' Assigning 0 here raises TxtPomerX_TextChanged, which also sets Pomerx to 0 and Y to
