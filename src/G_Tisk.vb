@@ -8,13 +8,10 @@ Module G_Tisk
     ''' Rows step by 20, so the k-th row of a block sits at its heading's y + 20*k.
     ''' </summary>
     Public Sub PrintText(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
-        Dim fn1, fn1b, fn2, fn3 As Font
-        Dim fmNorm As New Font("Arial", 8, FontStyle.Regular)
+        Dim fn1, fn1b, fn2 As Font
         fn1 = New Font("Arial", 10, FontStyle.Regular)
         fn1b = New Font("Arial", 10, FontStyle.Bold)
         fn2 = New Font("Arial", 12, FontStyle.Bold)
-        fn3 = New Font("Arial", 14, FontStyle.Bold)
-        Dim fSymbol As New Font("Symbol", 10, FontStyle.Regular)
         Dim fLogo As New Font("Comic Sans MS", 14, FontStyle.Italic)
         Dim gfx As Graphics = ev.Graphics
         ' Mono's printer Graphics takes a unit as a point, not as 1/100 inch as the preview does.
@@ -190,7 +187,7 @@ Module G_Tisk
         gfx.DrawString("-", fn1, Brushes.Black, 720, 720)
         gfx.DrawString("Výsledky ", fn2, Brushes.Black, 50, 740)
 
-        For Each pismo As Font In {fmNorm, fn1, fn1b, fn2, fn3, fSymbol, fLogo}
+        For Each pismo As Font In {fn1, fn1b, fn2, fLogo}
             pismo.Dispose()
         Next
         ' This clears only the local variable. The Graphics comes from the event args and is not
