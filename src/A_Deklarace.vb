@@ -31,9 +31,6 @@ Module A_Deklarace
 
 
     Public Rizol As Single
-    ''' <summary>
-    ''' An upper bound of 400 gives 401 slots, indexed 0 to 400.
-    ''' </summary>
     Public PoleTmred(400) As String
     Public PoleTinred(400) As String
     Public PoleTabsred(400) As String

@@ -5,9 +5,6 @@ Module B_Deklarace_objektu
     Public Latkax, Latkay As String
     Public Pomerx, Pomery As Single
     Public Koncentrace As Single
-    ''' <summary>
-    ''' Typed As Object, so member access on these is late bound and checked only at run time.
-    ''' </summary>
     Public MaterialAbs, TypSpoje, MaterialIzol, VolbaZad1, VolbaZad2, PrestupHpp1a, SalaniHsp1a, PrestupHpz2abs, PrestupHpp2abs, Turbproudeni, Lamproudeni, Vypocet1, Vypocet2, TeplotaIN, Graf, InstalKol1, InstalKol2 As Object
 
     Public ObrazekGrafu As New Collection

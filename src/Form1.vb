@@ -1,7 +1,6 @@
 Public Class Form1
 
     Private Sub btnPokracuj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPokracuj.Click
-        ' Setting DialogResult closes the modally shown form and returns OK.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 

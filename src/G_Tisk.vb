@@ -190,11 +190,7 @@ Module G_Tisk
         For Each pismo As Font In {fn1, fn1b, fn2, fLogo}
             pismo.Dispose()
         Next
-        ' This clears only the local variable. The Graphics comes from the event args and is not
-        ' disposed here.
         gfx = Nothing
-        ' False makes this the last page: PrintPage is not raised again, and anything drawn below
-        ' the printable area is lost rather than carried over.
         ev.HasMorePages = False
     End Sub
 End Module

@@ -6,10 +6,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Kolektor
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
-	''' <summary>
-	''' WithEvents lets Handles clauses follow the field: assigning a new control rewires those
-	''' handlers to it, and assigning Nothing detaches them.
-	''' </summary>
 	Public WithEvents Label3_41 As System.Windows.Forms.Label
 	Public WithEvents Label3_40 As System.Windows.Forms.Label
 	Public WithEvents Label21 As System.Windows.Forms.Label

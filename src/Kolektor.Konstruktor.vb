@@ -1,43 +1,23 @@
 Partial Public Class Kolektor
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' One PageSettings per form instance, so page choices stored here last only as long as this
-    ''' form.
-    ''' </summary>
     Private PrintPageSettings As New System.Drawing.Printing.PageSettings()
-    ''' <summary>
-    ''' The ! suffix makes 10.0 a Single, which is the type the Font constructor takes for the size.
-    ''' The unit defaults to points.
-    ''' </summary>
     Private PrintFont As New System.Drawing.Font("Arial", 10.0!)
 
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' InitializeComponent must run right after the base constructor. Until it does, every
-    ''' WithEvents control field below is Nothing, and any code that touches one throws.
-    ''' </summary>
     Public Sub New()
         MyBase.New()
         InitializeComponent()
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' When disposing is False the call comes from the finalizer, where other managed objects
-        ' must not be touched. The Nothing check covers a form with no container components.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' The base call comes last so the form's own handle and child controls are released after
-        ' the components.
         MyBase.Dispose(disposing)
     End Sub
 
-    ''' <summary>
-    ''' These fields are Public WithEvents, so any code holding the form can read or replace them.
-    ''' Assigning a new control moves every Handles-bound handler to it and detaches the old one.
-    ''' </summary>
     Public WithEvents Frame1 As System.Windows.Forms.GroupBox
     Public WithEvents Txtfi As System.Windows.Forms.TextBox
     Public WithEvents TxtG As System.Windows.Forms.TextBox
@@ -94,10 +74,6 @@ Partial Public Class Kolektor
     Public WithEvents Label1_10 As System.Windows.Forms.Label
     Public WithEvents Label1_3 As System.Windows.Forms.Label
     Public WithEvents Frame3 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' Radio buttons exclude each other only within the same parent container. Moving one to
-    ''' another frame lets both be checked at once.
-    ''' </summary>
     Public WithEvents Option1 As System.Windows.Forms.RadioButton
     Public WithEvents Option2 As System.Windows.Forms.RadioButton
     Public WithEvents Picture2 As System.Windows.Forms.PictureBox

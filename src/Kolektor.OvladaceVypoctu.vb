@@ -3,11 +3,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Public Class Kolektor
 	Inherits System.Windows.Forms.Form
-	''' <summary>
-	''' Fields are declared WithEvents so that any Handles clause in this partial class binds to
-	''' whatever control the field currently holds. Assigning a different instance moves those
-	''' handlers to it and detaches them from the old one.
-	''' </summary>
 	Public WithEvents Label3_27 As System.Windows.Forms.Label
 	Public WithEvents Label3_26 As System.Windows.Forms.Label
 	Public WithEvents Label3_25 As System.Windows.Forms.Label

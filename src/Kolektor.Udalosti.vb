@@ -20,8 +20,6 @@ Partial Public Class Kolektor
             PrintPreviewDialog1.Document = PrintDocument1
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
-            ' The second argument of MessageBox.Show is the caption, so the exception text appears
-            ' in the title bar.
             System.Windows.Forms.MessageBox.Show("Lituji, ale náhled se nezdařil!", ex.ToString())
         End Try
     End Sub

@@ -11,7 +11,6 @@ Partial Public Class Kolektor
         Dim FSO As Object
         Dim objFile As Object
         Try
-            ' The late-bound COM calls below compile only because Option Strict is Off.
             FSO = CreateObject("Scripting.FileSystemObject")
             ' True overwrites an existing file at the status bar path. An empty or invalid path
             ' throws here and goes to the Catch.
@@ -83,7 +82,6 @@ Partial Public Class Kolektor
             objFile.WriteBlankLines(3)
             objFile.Close()
         Catch ex As Exception
-            ' The second argument is the caption, so the exception text appears in the title bar.
             MessageBox.Show("Lituji, ale uložení se nezdařilo!", ex.ToString)
         End Try
 	End Sub

@@ -6,8 +6,6 @@ Partial Public Class Kolektor
         SaveFileDialog1.Filter = "Soubory programu Kolektor (*.kol)|*.kol"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim objFile, fs
-            ' Both variables are untyped Objects, so the FileSystemObject calls are late-bound COM
-            ' calls.
             fs = CreateObject("Scripting.FileSystemObject")
             ' True overwrites an existing file, and the omitted unicode argument makes this an
             ' ASCII text file.

@@ -8,20 +8,9 @@ Partial Public Class Kolektor
     Inherits System.Windows.Forms.Form
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' Each control here is declared WithEvents, so any handler bound to it by a Handles clause
-    ''' follows the field, not the object. Assigning a different control to one of these fields
-    ''' moves those handlers to the new control, and setting a field to Nothing detaches them.
-    ''' Replacing a control at run time should therefore go through the field, or the handlers stay
-    ''' on the old instance.
-    ''' </summary>
     Friend WithEvents StatusBar1 As System.Windows.Forms.StatusBar
     Friend WithEvents StatusBarPanel1 As System.Windows.Forms.StatusBarPanel
     Friend WithEvents StatusBarPanel2 As System.Windows.Forms.StatusBarPanel
-    ''' <summary>
-    ''' MainMenu and StatusBar are the older Windows Forms menu and status controls; they are
-    ''' distinct types from MenuStrip and StatusStrip and are not interchangeable with them.
-    ''' </summary>
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
@@ -46,19 +35,10 @@ Partial Public Class Kolektor
     Friend WithEvents MnuSaveAsItem As System.Windows.Forms.MenuItem
     Friend WithEvents MnuPrintItem As System.Windows.Forms.MenuItem
     Friend WithEvents MnuExitItem As System.Windows.Forms.MenuItem
-    ''' <summary>
-    ''' The common dialogs are fields of the form, so one instance of each is reused for every open,
-    ''' save, print and preview action, and settings changed on it carry over to the next use within
-    ''' the session.
-    ''' </summary>
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
-    ''' <summary>
-    ''' PrintDocument raises its page events on the instance held here, so a Handles clause on
-    ''' PrintDocument1 only fires for printing or previewing that goes through this same object.
-    ''' </summary>
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents MnuVypocetItem As System.Windows.Forms.MenuItem
     Friend WithEvents MnuPreviewItem As System.Windows.Forms.MenuItem
@@ -129,11 +109,6 @@ Partial Public Class Kolektor
     'Required by the Windows Form Designer 
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' VB string operators and functions such as &amp; and Len treat Nothing as an empty string,
-    ''' but calling a String instance member on this field while it is still Nothing throws
-    ''' NullReferenceException.
-    ''' </summary>
     Public StringToPrint As String
 
 #End Region
