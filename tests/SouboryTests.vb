@@ -1,4 +1,4 @@
-''' <summary>One test a job of the file menu and the export.</summary>
+''' <summary>Save as, Save, Open and the results export, as a user works the file menu.</summary>
 Public Class SouboryTests
     Private ReadOnly Slozka As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "kolektor-" & Guid.NewGuid().ToString("N"))).FullName
 

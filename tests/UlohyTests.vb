@@ -1,4 +1,4 @@
-''' <summary>One test a job of the calculation, as a user works the form.</summary>
+''' <summary>What the main window does, as a user works it.</summary>
 Public Class UlohyTests
 
     <Fact>
